@@ -10,17 +10,17 @@ Public Class Form2
     End Sub
 
     Private Sub cmdgen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdgen.Click
-        Dim thead1 As String = txt1.Text
-        Dim thead2 As String = txt2.Text
-        Dim tr1 As String = txtc1.Text
-        Dim tr2 As String = txtc2.Text
+        Dim th1 As String = txt1.Text
+        Dim th2 As String = txt2.Text
+        Dim td1 As String = txtc1.Text
+        Dim td2 As String = txtc2.Text
 
         ' Plain assignment starts the output over, so pressing Generate again replaces the earlier
         ' table instead of adding to it.
-        txtend.Text = "<table><tbody><tr>" & Environment.NewLine & "<th>" & thead1 & "</th>"
-        txtend.Text &= Environment.NewLine & "<th>" & thead2 & "</th></tr>"
-        txtend.Text &= Environment.NewLine & "<tr><td>" & tr1 & "</td>"
-        txtend.Text &= Environment.NewLine & "<td>" & tr2 & "</td></tr>"
+        txtend.Text = "<table><tbody><tr>" & Environment.NewLine & "<th>" & th1 & "</th>"
+        txtend.Text &= Environment.NewLine & "<th>" & th2 & "</th></tr>"
+        txtend.Text &= Environment.NewLine & "<tr><td>" & td1 & "</td>"
+        txtend.Text &= Environment.NewLine & "<td>" & td2 & "</td></tr>"
         txtend.Text &= Environment.NewLine & "</tbody></table>"
     End Sub
 End Class

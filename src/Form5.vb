@@ -7,9 +7,9 @@ Public Class Form5
 
     Private Sub cmdgen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdgen.Click
 
-        Dim c1, c2, c3, c4, h2, h3, h4, temp5 As String
-        ' temp5 holds the first heading; empty boxes still produce empty cells.
-        temp5 = txt1.Text
+        Dim c1, c2, c3, c4, h1, h2, h3, h4 As String
+        ' Empty boxes still produce empty cells.
+        h1 = txt1.Text
         h2 = txt2.Text
         h3 = txt3.Text
         h4 = txt4.Text
@@ -19,7 +19,7 @@ Public Class Form5
         c4 = txtc4.Text
         ' This assignment discards earlier output, so pressing Generate again replaces it; each
         ' following line appends one tag.
-        txtend.Text = "<table><tbody><tr>" + Environment.NewLine + "<th>" + temp5 + "</th>"
+        txtend.Text = "<table><tbody><tr>" + Environment.NewLine + "<th>" + h1 + "</th>"
         txtend.Text = txtend.Text + Environment.NewLine + "<th>" + h2 + "</th>"
         txtend.Text = txtend.Text + Environment.NewLine + "<th>" + h3 + "</th>"
         txtend.Text = txtend.Text + Environment.NewLine + "<th>" + h4 + "</th></tr>"
